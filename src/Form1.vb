@@ -11,6 +11,7 @@ Public Class Form1
         gkodtb.Text = "G0X0Y0Z0"
         isOmogucenoNaKlik = False
         modRada = "engraving"
+        pointRedniBroj = 1
     End Sub
     Private Sub addshapebtn_Click(sender As Object, e As EventArgs) Handles addshapebtn.Click
         ' Lift and stop the spindle before the header. Resetting pointRedniBroj makes the next
