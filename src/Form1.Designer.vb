@@ -69,6 +69,7 @@ Partial Class Form1
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.engravingtabbtn = New System.Windows.Forms.Button()
         Me.drillingtabbtn = New System.Windows.Forms.Button()
         Me.shapelinesettingspanel = New System.Windows.Forms.Panel()
@@ -700,6 +701,7 @@ Partial Class Form1
     Friend WithEvents spindspeednud As NumericUpDown
     Friend WithEvents Label15 As Label
     Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents EditToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ManualPositionToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AddPointToolStripMenuItem As ToolStripMenuItem

@@ -152,4 +152,21 @@ Public Class Form1Tests
         Click("SaveToolStripMenuItem")
         Assert.Equal(Find("gkodtb").Text, IO.File.ReadAllText(path))
     End Sub
+
+    <Fact>
+    Sub OpenLoadsTheChosenFileUnlessCancelled()
+        Dim gcode = "G0X0Y0Z0" + ControlChars.NewLine + "(END)"
+        IO.File.WriteAllText(Answer("OpenFileDialog1", "Cancel"), gcode)
+        Click("OpenToolStripMenuItem")
+        Assert.Equal("G0X0Y0Z0", Find("gkodtb").Text)
+        Answer("OpenFileDialog1", "Open")
+        Click("OpenToolStripMenuItem")
+        Assert.Equal(gcode, Find("gkodtb").Text)
+    End Sub
+
+    <Fact>
+    Sub ExitClosesTheWindow()
+        Click("ExitToolStripMenuItem")
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
