@@ -12,6 +12,8 @@ Public Class Form1
         isOmogucenoNaKlik = False
         modRada = "engraving"
         pointRedniBroj = 1
+        ' G-code takes a decimal point, whatever the machine's locale writes.
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
     End Sub
     Private Sub addshapebtn_Click(sender As Object, e As EventArgs) Handles addshapebtn.Click
         ' Lift and stop the spindle before the header. Resetting pointRedniBroj makes the next
@@ -56,7 +58,7 @@ Public Class Form1
                 DopisiKomandu("Z" + safeheighttb.Text)
                 DopisiKomandu("M4")
                 ' The depth is entered as a positive number and negated here.
-                DopisiKomandu("Z-" + drildepthtb.Text)
+                DopisiKomandu("G1Z-" + drildepthtb.Text)
                 pointRedniBroj += 1
                 prex = (CDbl(xpostb.Text) * previewpb.Size.Width) / 130
                 prey = (CDbl(ypostb.Text) * previewpb.Size.Height) / 188
@@ -68,8 +70,8 @@ Public Class Form1
             End If
         ElseIf modRada = "drilling" Then
             DopisiKomandu("G0Z" + safeheighttb.Text)
-            ' Feed, speed and spindle start are emitted only once, until a shape resets the
-            ' counter.
+            ' Feed, speed and spindle start are emitted only once, until a shape or a change of
+            ' mode resets the counter.
             If pointRedniBroj = 1 Then
                 DopisiKomandu("F" + feedratetb.Text + "S" & spindspeednud.Value)
                 DopisiKomandu("M4")
@@ -80,6 +82,8 @@ Public Class Form1
             DopisiKomandu("G0Z" + safeheighttb.Text)
             gr.DrawEllipse(peroGravure, posx - 5, posy - 5, 10, 10)
         End If
+        peroGravure.Dispose()
+        gr.Dispose()
     End Sub
     Private Sub previewpb_MouseMove(sender As Object, e As MouseEventArgs) Handles previewpb.MouseMove
         ' This is the inverse of the mapping in addpointbtn_Click, but with the designer size of
@@ -125,12 +129,14 @@ Public Class Form1
         Dopisi("(END)")
     End Sub
     Private Sub engravingtabbtn_Click(sender As Object, e As EventArgs) Handles engravingtabbtn.Click
+        If modRada <> "engraving" Then pointRedniBroj = 1
         modRada = "engraving"
         engravingtabbtn.BackColor = BackColor
         drillingtabbtn.BackColor = Color.White
         shapelinesettingspanel.Visible = True
     End Sub
     Private Sub drillingtabbtn_Click(sender As Object, e As EventArgs) Handles drillingtabbtn.Click
+        If modRada <> "drilling" Then pointRedniBroj = 1
         modRada = "drilling"
         engravingtabbtn.BackColor = Color.White
         drillingtabbtn.BackColor = BackColor

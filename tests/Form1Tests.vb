@@ -5,7 +5,9 @@ Public Class Form1Tests
     ReadOnly form As New Form1()
     Dim folder As String
 
+    ' As on a machine whose locale writes a decimal comma.
     Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
         form.Show()
     End Sub
 
@@ -94,12 +96,12 @@ Public Class Form1Tests
         Click("pointpositionbtn")
         Mouse("OnClick", EventArgs.Empty)
         Assert.Equal({"65", "94"}, {Find("xpostb").Text, Find("ypostb").Text})
-        Mouse("OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+        Mouse("OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 100, 100, 0))
         Mouse("OnClick", EventArgs.Empty)
         Assert.Equal("65", Find("xpostb").Text)
         Click("ManualPositionToolStripMenuItem")
         Mouse("OnClick", EventArgs.Empty)
-        Assert.Equal("0", Find("xpostb").Text)
+        Assert.Equal({"24.44", "26.7"}, {Find("xpostb").Text, Find("ypostb").Text})
     End Sub
 
     <Fact>
@@ -107,7 +109,7 @@ Public Class Form1Tests
         Type("xpostb", "10")
         Type("ypostb", "20")
         Click("addpointbtn")
-        Assert.Equal({"G0X10Y20", "Z1.2", "M4", "Z-0.15"}, LastLines(4))
+        Assert.Equal({"G0X10Y20", "Z1.2", "M4", "G1Z-0.15"}, LastLines(4))
         Type("xpostb", "30")
         Click("AddPointToolStripMenuItem")
         Assert.Equal("G1X30Y20", LastLines(1)(0))
@@ -127,16 +129,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub TabsSwitchModeColoursAndShapePanel()
+    Sub TabsSwitchModeColoursShapePanelAndRestartThePoints()
         Dim engraving = Find("engravingtabbtn"), drilling = Find("drillingtabbtn")
+        Click("addpointbtn")
+        Click("engravingtabbtn")
+        Click("addpointbtn")
+        Assert.Equal("G1X0Y0", LastLines(1)(0))
         Click("drillingtabbtn")
         Assert.False(Find("shapelinesettingspanel").Visible)
         Assert.Equal({form.BackColor, Drawing.Color.White}, {drilling.BackColor, engraving.BackColor})
+        Click("addpointbtn")
+        Assert.Equal("F50S1000", LastLines(5)(0))
         Click("engravingtabbtn")
         Assert.True(Find("shapelinesettingspanel").Visible)
         Assert.Equal({form.BackColor, Drawing.Color.White}, {engraving.BackColor, drilling.BackColor})
         Click("addpointbtn")
-        Assert.Equal("G0X0Y0", LastLines(4)(0))
+        Assert.Equal({"G0X0Y0", "Z1.2", "M4", "G1Z-0.15"}, LastLines(4))
     End Sub
 
     <Fact>
