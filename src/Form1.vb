@@ -60,8 +60,8 @@ Public Class Form1
                 ' The depth is entered as a positive number and negated here.
                 DopisiKomandu("G1Z-" + drildepthtb.Text)
                 pointRedniBroj += 1
-                prex = (CDbl(xpostb.Text) * previewpb.Size.Width) / 130
-                prey = (CDbl(ypostb.Text) * previewpb.Size.Height) / 188
+                prex = posx
+                prey = posy
             Else
                 DopisiKomandu("G1X" + xpostb.Text + "Y" + ypostb.Text)
                 gr.DrawLine(peroGravure, prex, prey, posx, posy)
